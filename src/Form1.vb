@@ -795,11 +795,11 @@ Public Class Form1
 
     End Sub
 
-    Private Sub TextBox24_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox24_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox24.MouseLeave
         RichTextBox1.Text = ""
     End Sub
 
-    Private Sub TextBox24_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TextBox24_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox24.MouseMove
         Dim Mess_d As String = "Modulo Pollici"
         RichTextBox1.Text = Mess_d
     End Sub
