@@ -228,6 +228,10 @@ Public Class Form1
     Private Sub TextBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox3.TextChanged
         ' TextBox10 takes the value of whichever of TextBox2 or TextBox3 changed last. This copy
         ' does not clear the speed results.
+        If TextBox3.Text = "" Then
+            TextBox10.Text = ""
+            Exit Sub
+        End If
         Dim rap_fin As Double = TextBox3.Text
         TextBox10.Text = rap_fin
     End Sub
@@ -632,8 +636,8 @@ Public Class Form1
             Diam_Ester_m = TextBox20.Text
             N_denti = TextBox19.Text
             ' In this mode the diameter is used as entered, in inches according to the hover text.
-            ' 102 teeth on 1,6 gives 63,75.
-            Diam_Prim_p = N_denti / Diam_Ester_m
+            ' Pitch = (teeth + 2) / outside diameter, so 46 teeth on 1 inch gives 48.
+            Diam_Prim_p = (N_denti + 2) / Diam_Ester_m
             TextBox24.Text = Diam_Prim_p
         End If
         If ComboBox7.Text = "Determina" Then
@@ -643,8 +647,8 @@ Public Class Form1
 
             N_denti = TextBox19.Text
             Diam_Prim_m = Diam_Ester_m / (N_denti + 2)
-            ' With the same 41,6 mm and 102 teeth, 102 / 1,638 is about 62,3.
-            Diam_Prim_p = N_denti / Diam_Ester_p
+            ' With the same 41,6 mm and 102 teeth, 104 / 1,638 is about 63,5.
+            Diam_Prim_p = (N_denti + 2) / Diam_Ester_p
             TextBox21.Text = Diam_Prim_m
             TextBox24.Text = Diam_Prim_p
 
@@ -855,8 +859,9 @@ Public Class Form1
         Dim Modulo As Double
         Dim diam_est As Double = TextBox25.Text
         Dim numero_denti As Double
-        ' Used only by the P entries. With 41,6 this is 0,1638, and 32 / 0,1638 is about 195,4.
-        numero_denti = diam_est / 254
+        ' Used only by the P entries: the diameter in inches. With 41,6 this is 1,638, and
+        ' 32 × 1,638 − 2 is about 50,4.
+        numero_denti = diam_est / 25.4
 
         If ComboBox8.Text = "Mod. 0.40" Then
             ' The string is converted through the culture, so "0,40" reads as 0,4 only with a
@@ -879,15 +884,15 @@ Public Class Form1
         End If
         If ComboBox8.Text = "Mod. P32" Then
             Modulo = ("0,7937")
-            TextBox26.Text = 32 / numero_denti
+            TextBox26.Text = 32 * numero_denti - 2
         End If
         If ComboBox8.Text = "Mod. P48" Then
             Modulo = ("0,5292")
-            TextBox26.Text = 48 / numero_denti
+            TextBox26.Text = 48 * numero_denti - 2
         End If
         If ComboBox8.Text = "Mod. P64" Then
             Modulo = ("0,3968")
-            TextBox26.Text = 64 / numero_denti
+            TextBox26.Text = 64 * numero_denti - 2
         End If
     End Sub
 

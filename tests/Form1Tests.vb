@@ -47,9 +47,11 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub DifferentialRatio()
+    Public Sub DifferentialRatioAndEmptyingItsKnownFinalRatio()
         f.Button2.PerformClick()
         Assert.Equal("0,12", f.TextBox4.Text)
+        f.TextBox3.Text = ""
+        Assert.Equal("", f.TextBox10.Text)
     End Sub
 
     <Fact>
@@ -79,11 +81,17 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub InchModuleOfNoStandardSizeStaysPlain()
+    Public Sub InchModuleOfAStandardPitchTurnsGreenAndAnotherStaysPlain()
         f.ComboBox7.Text = "Pollici"
-        f.TextBox20.Text = "1,6"
+        f.TextBox20.Text = "1"
+        f.TextBox19.Text = "46"
         f.Button7.PerformClick()
-        Assert.Equal("63,75", f.TextBox24.Text)
+        Assert.Equal("48", f.TextBox24.Text)
+        Assert.Equal(Color.LawnGreen, f.TextBox24.BackColor)
+        f.TextBox20.Text = "1,6"
+        f.TextBox19.Text = "102"
+        f.Button7.PerformClick()
+        Assert.Equal("65", f.TextBox24.Text)
         Assert.NotEqual(Color.LawnGreen, f.TextBox24.BackColor)
         Assert.Equal("", f.TextBox21.Text)
     End Sub
@@ -93,7 +101,7 @@ Public Class Form1Tests
         f.ComboBox7.Text = "Determina"
         f.Button7.PerformClick()
         Assert.Equal("0,4", f.TextBox21.Text)
-        Assert.StartsWith("62,27884615", f.TextBox24.Text)
+        Assert.StartsWith("63,5", f.TextBox24.Text)
     End Sub
 
     <Fact>
@@ -116,10 +124,11 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub TeethFromAPitchEntryUseTheCodesOwnFormula()
+    Public Sub TeethFromAPitchEntry()
         f.ComboBox8.Text = "Mod. P32"
+        f.TextBox25.Text = "25,4"
         f.Button9.PerformClick()
-        Assert.Equal("195,384615384615", f.TextBox26.Text)
+        Assert.Equal("30", f.TextBox26.Text)
     End Sub
 
     <Fact>
