@@ -10,11 +10,11 @@ Public Class Form1
         ' to 50 for ComboBox2.
         Dim Denti_A As Integer = ComboBox1.Text
         Dim Denti_B As Integer = ComboBox2.Text
-        Dim X As Double = TextBox1.Text
+        Dim rap_diff As Double = TextBox1.Text
         ' Visual Basic's "/" always returns Double, even for two Integers, so 50 / 6 is 8,333 and
         ' not 8. With diff ratio 1 the final ratio is 8,333. A zero pinion gives Infinity rather
         ' than an exception.
-        Dim Risultato As Double = (Denti_A / Denti_B) * X
+        Dim Risultato As Double = (Denti_A / Denti_B) * rap_diff
         ' Writing TextBox2 raises TextBox2_TextChanged, which passes the ratio to TextBox10 for
         ' the speed calculation.
         TextBox2.Text = Risultato
@@ -57,13 +57,13 @@ Public Class Form1
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim Diff_1 As Double = ComboBox4.Text
-        Dim rapp_fin As Double = ComboBox3.Text
-        Dim rap_diff As Double = TextBox3.Text
+        Dim Denti_A As Double = ComboBox4.Text
+        Dim Denti_B As Double = ComboBox3.Text
+        Dim rap_fin As Double = TextBox3.Text
         ' This inverts the Button1 formula: diff = final × pinion / crown. Going by the hover
         ' texts, ComboBox3 is the pinion and ComboBox4 the crown. With the load defaults this is 1
         ' × 6 / 50 = 0,12. A crown of 8,333 final on 50/6 gives back 1.
-        Dim Resultato_1 As Double = (rap_diff * rapp_fin) / Diff_1
+        Dim Resultato_1 As Double = (rap_fin * Denti_B) / Denti_A
         TextBox4.Text = Resultato_1
     End Sub
 
