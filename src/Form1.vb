@@ -165,10 +165,10 @@ Public Class Form1
         Dim KV As Double = ComboBox5.Text
         ' Multiplication is symmetric, so it does not matter which of the two boxes holds the
         ' voltage and which the KV. With 8,45 and 1000 the result is 8450 rpm.
-        Dim Rmnax As Double = Volt * KV
+        Dim Rpm_max As Double = Volt * KV
         ' Writing TextBox6 copies the rpm into TextBox9 through TextBox6_TextChanged, ready for
         ' the speed button.
-        TextBox6.Text = Rmnax
+        TextBox6.Text = Rpm_max
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
@@ -182,10 +182,10 @@ Public Class Form1
         ' Wheel revolutions per minute. A ratio of 0 gives Infinity, not an exception.
         Dim giri_gomma As Double = giri_motore / rap_fin
         ' Multiplying by 60 turns mm per minute into mm per hour.
-        Dim Mm_m As Double = (giri_gomma * C_gomma) * 60
+        Dim Mm_h As Double = (giri_gomma * C_gomma) * 60
         ' One km is 1.000.000 mm. With 10000 rpm, ratio 1 and a 60 mm wheel: 10000 × 188,4 × 60 =
         ' 113.040.000 mm/h, which is 113,04 km/h.
-        Dim Km_h As Double = Mm_m / 1000000
+        Dim Km_h As Double = Mm_h / 1000000
         TextBox8.Text = Km_h
         ' Rollout is the distance travelled per motor revolution, in mm. That is 188,4 at ratio 1
         ' and about 22,6 at ratio 8,333.
@@ -357,13 +357,13 @@ Public Class Form1
         ' Integer conversion rounds a decimal entry to a whole number, so "12,6" becomes 13.
         Dim W_Motor As Integer = TextBox12.Text 'Potenza motore
         Dim gr_auto As Integer = TextBox11.Text 'Peso automodello in gr.
-        Dim CV As Integer = 1000
-        Dim Peso_CV = (W_Motor * 0.0013596) 'La potenza in Cv è la potenza in Watt/1000 * 1,3596
-        Dim Peso_gr As Double = gr_auto / CV 'Il peso è in gr, per trasformarlo in kg divido il Peso per 1000
+        Dim Gr_per_Kg As Integer = 1000
+        Dim Potenza_CV = (W_Motor * 0.0013596) 'La potenza in Cv è la potenza in Watt/1000 * 1,3596
+        Dim Peso_kg As Double = gr_auto / Gr_per_Kg 'Il peso è in gr, per trasformarlo in kg divido il Peso per 1000
         ' Result in kg/CV. With 1300 g and 200 W: 1,3 / 0,27192 = 4,78. A power of 0 gives
         ' Infinity, not an exception. TextBox13's MaxLength of 8 limits typing only, not text set
         ' from code.
-        Dim Peso_Normal As Double = Peso_gr / Peso_CV
+        Dim Peso_Normal As Double = Peso_kg / Potenza_CV
         TextBox13.Text = Peso_Normal
     End Sub
 
@@ -424,10 +424,10 @@ Public Class Form1
         Dim m As Double = TextBox14.Text
         Dim t As Double = TextBox15.Text
         Dim s As Double = m * 2
-        Dim v As Double = t * t
+        Dim t_quadro As Double = t * t
         ' Derived from s = a·t²/2 for a start from rest: a = 2·distance / time². With 10 m in 3 s,
         ' 20 / 9 = 2,22.
-        Dim a As Double = s / v
+        Dim a As Double = s / t_quadro
         TextBox16.Text = a
 
     End Sub
