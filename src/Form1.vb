@@ -619,9 +619,9 @@ Public Class Form1
         Dim Diam_Ester_p As Double
         Dim Diam_Ester_m As Double
         'Modulo Metrico
-        Dim Diam_Prim_m As Double
+        Dim Modulo_m As Double
         'Modulo Pollici
-        Dim Diam_Prim_p As Double
+        Dim Modulo_p As Double
         ' Modes match the exact item text. Any other text writes nothing, and both result boxes
         ' stay empty from the clearing above.
         If ComboBox7.Text = "Metrico" Then
@@ -629,16 +629,16 @@ Public Class Form1
             N_denti = TextBox19.Text
             ' Module = outside diameter / (teeth + 2). With 41,6 mm and 102 teeth, 41,6 / 104 =
             ' 0,4.
-            Diam_Prim_m = Diam_Ester_m / (N_denti + 2)
-            TextBox21.Text = Diam_Prim_m
+            Modulo_m = Diam_Ester_m / (N_denti + 2)
+            TextBox21.Text = Modulo_m
         End If
         If ComboBox7.Text = "Pollici" Then
             Diam_Ester_m = TextBox20.Text
             N_denti = TextBox19.Text
             ' In this mode the diameter is used as entered, in inches according to the hover text.
             ' Pitch = (teeth + 2) / outside diameter, so 46 teeth on 1 inch gives 48.
-            Diam_Prim_p = (N_denti + 2) / Diam_Ester_m
-            TextBox24.Text = Diam_Prim_p
+            Modulo_p = (N_denti + 2) / Diam_Ester_m
+            TextBox24.Text = Modulo_p
         End If
         If ComboBox7.Text = "Determina" Then
             Diam_Ester_m = TextBox20.Text
@@ -646,11 +646,11 @@ Public Class Form1
             Diam_Ester_p = Diam_Ester_m / 25.4
 
             N_denti = TextBox19.Text
-            Diam_Prim_m = Diam_Ester_m / (N_denti + 2)
+            Modulo_m = Diam_Ester_m / (N_denti + 2)
             ' With the same 41,6 mm and 102 teeth, 104 / 1,638 is about 63,5.
-            Diam_Prim_p = (N_denti + 2) / Diam_Ester_p
-            TextBox21.Text = Diam_Prim_m
-            TextBox24.Text = Diam_Prim_p
+            Modulo_p = (N_denti + 2) / Diam_Ester_p
+            TextBox21.Text = Modulo_m
+            TextBox24.Text = Modulo_p
 
         End If
         ' Color.Empty returns the boxes to their default colour, so a green left by the previous
@@ -858,41 +858,41 @@ Public Class Form1
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         Dim Modulo As Double
         Dim diam_est As Double = TextBox25.Text
-        Dim numero_denti As Double
+        Dim diam_pollici As Double
         ' Used only by the P entries: the diameter in inches. With 41,6 this is 1,638, and
         ' 32 × 1,638 − 2 is about 50,4.
-        numero_denti = diam_est / 25.4
+        diam_pollici = diam_est / 25.4
 
         If ComboBox8.Text = "Mod. 0.40" Then
             ' The string is converted through the culture, so "0,40" reads as 0,4 only with a
             ' comma decimal separator.
-            Modulo = ("0,40")
+            Modulo = "0,40"
             ' Teeth = outside diameter / module − 2. 41,6 / 0,4 − 2 = 102, the designer default.
             TextBox26.Text = diam_est / Modulo - 2
         End If
         If ComboBox8.Text = "Mod. 0.60" Then
-            Modulo = ("0,60")
+            Modulo = "0,60"
             TextBox26.Text = diam_est / Modulo - 2
         End If
         If ComboBox8.Text = "Mod. 0.80" Then
-            Modulo = ("0,80")
+            Modulo = "0,80"
             TextBox26.Text = diam_est / Modulo - 2
         End If
         If ComboBox8.Text = "Mod. 1" Then
-            Modulo = ("1")
+            Modulo = "1"
             TextBox26.Text = diam_est / Modulo - 2
         End If
         If ComboBox8.Text = "Mod. P32" Then
-            Modulo = ("0,7937")
-            TextBox26.Text = 32 * numero_denti - 2
+            Modulo = "0,7937"
+            TextBox26.Text = 32 * diam_pollici - 2
         End If
         If ComboBox8.Text = "Mod. P48" Then
-            Modulo = ("0,5292")
-            TextBox26.Text = 48 * numero_denti - 2
+            Modulo = "0,5292"
+            TextBox26.Text = 48 * diam_pollici - 2
         End If
         If ComboBox8.Text = "Mod. P64" Then
-            Modulo = ("0,3968")
-            TextBox26.Text = 64 * numero_denti - 2
+            Modulo = "0,3968"
+            TextBox26.Text = 64 * diam_pollici - 2
         End If
     End Sub
 
