@@ -901,8 +901,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button9_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button9.MouseLeave
-        Dim Mess As String = ""
-        RichTextBox1.Text = Mess
+        RichTextBox1.Text = ""
     End Sub
 
     Private Sub Button9_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button9.MouseMove
@@ -911,8 +910,7 @@ Public Class Form1
     End Sub
 
     Private Sub TextBox25_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox25.MouseLeave
-        Dim Mess As String = ""
-        RichTextBox1.Text = Mess
+        RichTextBox1.Text = ""
     End Sub
 
     Private Sub TextBox25_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox25.MouseMove
@@ -925,8 +923,7 @@ Public Class Form1
     End Sub
 
     Private Sub TextBox26_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox26.MouseLeave
-        Dim Mess As String = ""
-        RichTextBox1.Text = Mess
+        RichTextBox1.Text = ""
     End Sub
 
     Private Sub TextBox26_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox26.MouseMove
